@@ -12,6 +12,8 @@ Partial Public Class frmMain
 
     Public Sub New()
         InitializeComponent()
+        DaysOfTheWeek = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DayNames
+        Months = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.MonthNames
         AddHandler NotifyIcon.MouseClick, AddressOf NotifyIcon_MouseClick
     End Sub
 
@@ -137,7 +139,7 @@ Partial Public Class frmMain
         End With
     End Sub
 
-    Private Sub NotifyIcon_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon.MouseDoubleClick
+    Private Sub NotifyIcon_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon.MouseDoubleClick
         If e.Button = Windows.Forms.MouseButtons.Left Then OpenInFullMode()
     End Sub
 

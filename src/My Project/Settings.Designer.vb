@@ -47,7 +47,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Tomato")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Gold")> _
         Public Property ColorAlarm() As Global.System.Drawing.Color
             Get
                 Return CType(Me("ColorAlarm"), Global.System.Drawing.Color)

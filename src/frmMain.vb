@@ -49,6 +49,8 @@ Partial Public Class frmMain
 
         UpdateClock()
         CheckAlarm()
+        ' Times the next tick for the middle of the next second, so that no second is skipped.
+        tmrTimer.Interval = 1500 - Now.Millisecond
 
     End Sub
 
@@ -356,8 +358,8 @@ Partial Public Class frmMain
         ' indexes today's page directly. Controls(1) is the time chooser group and Controls(0) is
         ' the file chooser group, because that is their designer add order.
         objControlTab = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(1)
-        ' Alarms match only on an exact second, so one fires only if a one-second tick lands
-        ' within that second. Today's page is checked first, then Daily, then the snooze time, and
+        ' Alarms match only on an exact second; tmrTimer_Tick times each tick to land within the
+        ' next second. Today's page is checked first, then Daily, then the snooze time, and
         ' only the first match triggers.
         If objControlTab.AlarmTriggered(strAlarmTime) Then
             Call TriggerAlarm()

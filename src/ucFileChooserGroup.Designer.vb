@@ -109,7 +109,7 @@ Partial Class ucFileChooserGroup
         'ucFileChooserGroup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.gbFiles)
         Me.Name = "ucFileChooserGroup"
         Me.Size = New System.Drawing.Size(392, 77)

@@ -156,6 +156,14 @@ Partial Public Class frmMain
     Private objOldFormLocation As Point
     Private objOldCursorLocation As Point
 
+    Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            UpdatePositions()
+            Me.Opacity = Me.Opacity / 2
+            Me.tmrMoveForm.Start()
+        End If
+    End Sub
+
     Private Sub frmMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.tmrMoveForm.Stop()

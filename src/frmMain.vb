@@ -19,6 +19,8 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Mono raises Load again when the handle is recreated, so this work is done once.
+        RemoveHandler MyBase.Load, AddressOf frmMain_Load
         Me.Text = My.Application.Info.Title + " - " + My.Application.Info.Description
         ' With no border the window has no title bar, so moving it relies on the tmrMoveForm drag
         ' code.

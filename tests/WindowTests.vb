@@ -34,6 +34,11 @@ Public Class WindowTests
     <Fact>
     Public Sub SendToTrayAndBackByTheTrayMenuOrAClick()
         Using objMain As frmMain = StartMain()
+            Dim strRooster As String = My.Application.Info.DirectoryPath & "/Sound Files/Rooster.wav"
+            Alarm(objMain, Now.DayOfWeek, 0).Time = "6:30:15"
+            Alarm(objMain, Now.DayOfWeek, 0).IsChecked = True
+            Files(objMain, Now.DayOfWeek)(1) = strRooster
+            Files(objMain, Now.DayOfWeek).IsChecked(1) = True
             ' With no window manager under Xvfb the window state stays Normal, so the tray shows the change.
             objMain.MinimizeToolStripMenuItem.PerformClick()
             Assert.False(objMain.ShowInTaskbar)
@@ -44,6 +49,10 @@ Public Class WindowTests
             objMenu(0).PerformClick()
             Assert.True(objMain.ShowInTaskbar)
             Assert.False(objMain.NotifyIcon.Visible)
+            Assert.Equal("6:30:15", Alarm(objMain, Now.DayOfWeek, 0).Time)
+            Assert.True(Alarm(objMain, Now.DayOfWeek, 0).IsChecked)
+            Assert.Equal(strRooster, Files(objMain, Now.DayOfWeek).SelectedFile)
+            Assert.Equal(6, objMenu.Count)
 
             objMain.MinimizeToolStripMenuItem.PerformClick()
             Raise(objMain.NotifyIcon, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))

@@ -27,8 +27,8 @@ Public Class ucFileChooserGroup
     'Return how many controls this group has
     Public ReadOnly Property FileChooserCount() As Integer
         Get
-            ' Counts every control in the group box, three per chooser, so this is 6 here.
-            Return gbFiles.Controls.Count
+            ' The group box holds three controls per chooser, so this is 2 here.
+            Return gbFiles.Controls.Count \ 3
         End Get
     End Property
 

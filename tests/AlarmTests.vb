@@ -143,6 +143,13 @@ Public Class AlarmTests
             objFiles.IsChecked(1) = True
             Assert.False(objFiles.IsChecked(2))
             Assert.Equal("mp3", objFiles.SelectedFileExtension)
+
+            ' Numbers 1 up to FileChooserCount reach each chooser's path.
+            Dim strPaths As New List(Of String)
+            For intChooser As Integer = 1 To objFiles.FileChooserCount
+                strPaths.Add(objFiles(intChooser))
+            Next
+            Assert.Equal({"/music/wake.up.mp3", My.Application.Info.DirectoryPath & "/Sound Files/Rooster.wav"}, strPaths)
         End Using
     End Sub
 

@@ -3,7 +3,7 @@ Public NotInheritable Class frmAboutBox
   Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Me.BackColor = My.Settings.ColorPrimary
     Me.ForeColor = My.Settings.ColorSecondary
-    Me.Opacity = My.Settings.Opacity
+    Me.Opacity = My.Settings.Opacity / 100
     lnkFeatureRequests.LinkColor = My.Settings.ColorTertiary
     lnkWebsite.LinkColor = My.Settings.ColorTertiary
 

@@ -462,14 +462,14 @@ Partial Public Class frmMain
     Private Sub FadeIn(ByVal sender As Object)
         Dim intOpacity As Integer
         For intOpacity = 0 To My.Settings.Opacity
-            sender.Opacity = intOpacity
+            sender.Opacity = intOpacity / 100
         Next
     End Sub
 
     Private Sub FadeOut(ByVal sender As Object)
         Dim intOpacity As Integer
         For intOpacity = My.Settings.Opacity To 0 Step -1
-            sender.Opacity = intOpacity
+            sender.Opacity = intOpacity / 100
         Next
     End Sub
 

@@ -3,7 +3,7 @@ Public NotInheritable Class frmSplashScreen
         ' Set form design
         BackColor = My.Settings.ColorPrimary
         ForeColor = My.Settings.ColorSecondary
-        Opacity = My.Settings.Opacity
+        Opacity = My.Settings.Opacity / 100
 
         ' Set text of labels
         If My.Application.Info.Title <> "" Then

@@ -97,8 +97,9 @@ Partial Public Class frmMain
             ResetSnooze()
         End If
 
-        ' Runs in every branch, so pressing the button always stops any sound that is playing.
-        SilenceAlarm()
+        ' Only the Snooze branch, taken while ringing, leaves this text, so a sound is stopped
+        ' only when one plays.
+        If sender.Text = "Un-&Snooze" Then SilenceAlarm()
 
     End Sub
 

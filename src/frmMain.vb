@@ -66,8 +66,11 @@ Partial Public Class frmMain
         tmpStringFormat.Alignment = StringAlignment.Center
         ' tabDays is OwnerDrawFixed, so tab headers get the custom colours only through this
         ' handler.
-        tmpGraphics.FillRectangle(New SolidBrush(objColorPrimary), e.Bounds)
-        tmpGraphics.DrawString(tmpTabPage.Text, tmpTabControl.Font, New SolidBrush(objColorTertiary), e.Bounds, tmpStringFormat)
+        Using tmpBackBrush As New SolidBrush(objColorPrimary), tmpTextBrush As New SolidBrush(objColorTertiary)
+            tmpGraphics.FillRectangle(tmpBackBrush, e.Bounds)
+            tmpGraphics.DrawString(tmpTabPage.Text, tmpTabControl.Font, tmpTextBrush, e.Bounds, tmpStringFormat)
+        End Using
+        tmpStringFormat.Dispose()
 
     End Sub
 

@@ -298,7 +298,7 @@ Partial Public Class frmMain
                 tmpTimeChooser.Time = My.Settings.Item(tmpTimeChooserGroup.Day & "Alarm" & CStr(tmpCurrentAlarm + 1)).ToString.Split("|").GetValue(0)
                 tmpTimeChooser.IsChecked = (My.Settings.Item(tmpTimeChooserGroup.Day & "Alarm" & CStr(tmpCurrentAlarm + 1)).ToString.Split("|").GetValue(1))
             Next
-            tmpFileChooserGroup = tmpCurrentTabPage.Controls(0) 'Within TabPage, their corO fileChooserGroup
+            tmpFileChooserGroup = tmpCurrentTabPage.Controls(0) 'Within TabPage, the FileChooserGroup
             tmpFileChooserGroup(1) = My.Settings.Item(tmpFileChooserGroup.Day & "File1").ToString.Split("|").GetValue(0)
             tmpFileChooserGroup.IsChecked(1) = (My.Settings.Item(tmpFileChooserGroup.Day & "File1").ToString.Split("|").GetValue(1))
             tmpFileChooserGroup(2) = My.Settings.Item(tmpFileChooserGroup.Day & "File2").ToString.Split("|").GetValue(0)
@@ -330,7 +330,7 @@ Partial Public Class frmMain
                 tmpTimeChooser = tmpTimeChooserGroup.gbAlarms.Controls(tmpCurrentAlarm) 'Each TimeChooser
                 My.Settings.Item(tmpTimeChooserGroup.Day & "Alarm" & CStr(tmpCurrentAlarm + 1)) = tmpTimeChooser.Time & "|" & tmpTimeChooser.IsChecked
             Next
-            tmpFileChooserGroup = tmpCurrentTabPage.Controls(0) 'Within TabPage, their corO fileChooserGroup
+            tmpFileChooserGroup = tmpCurrentTabPage.Controls(0) 'Within TabPage, the FileChooserGroup
             My.Settings.Item(tmpFileChooserGroup.Day & "File1") = tmpFileChooserGroup(1) & "|" & tmpFileChooserGroup.IsChecked(1)
             My.Settings.Item(tmpFileChooserGroup.Day & "File2") = tmpFileChooserGroup(2) & "|" & tmpFileChooserGroup.IsChecked(2)
         Next

@@ -24,7 +24,7 @@ Public Class ucFileChooserGroup
         End Set
     End Property
 
-    'Return how many controls this group has
+    'Return how many file choosers this group has
     Public ReadOnly Property FileChooserCount() As Integer
         Get
             ' The group box holds three controls per chooser, so this is 2 here.

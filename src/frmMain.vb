@@ -362,7 +362,7 @@ Partial Public Class frmMain
 
     Private Sub CheckAlarm()
 
-        Dim objControlTab As Object, strAlarmTime As String
+        Dim objTimeChooserGroup As Object, strAlarmTime As String
 
         ' Built without zero padding, e.g. 7:05:09 gives "7:5:9". Stored alarm times and
         ' strSnoozeTime must use the same format, or the string comparisons below never match.
@@ -371,18 +371,18 @@ Partial Public Class frmMain
         ' Tab pages are added Sunday to Saturday, then Daily, so Now.DayOfWeek (Sunday = 0)
         ' indexes today's page directly. Controls(1) is the time chooser group and Controls(0) is
         ' the file chooser group, because that is their designer add order.
-        objControlTab = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(1)
+        objTimeChooserGroup = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(1)
         ' Alarms match only on an exact second; tmrTimer_Tick times each tick to land within the
         ' next second. Today's page is checked first, then Daily, then the snooze time, and
         ' only the first match triggers.
-        If objControlTab.AlarmTriggered(strAlarmTime) Then
+        If objTimeChooserGroup.AlarmTriggered(strAlarmTime) Then
             Call TriggerAlarm()
             Exit Sub
         End If
 
         ' The last page is Daily, so its alarms apply every day.
-        objControlTab = Me.tabDays.Controls.Item(tabDays.TabPages.Count - 1).Controls(1)
-        If objControlTab.AlarmTriggered(strAlarmTime) Then
+        objTimeChooserGroup = Me.tabDays.Controls.Item(tabDays.TabPages.Count - 1).Controls(1)
+        If objTimeChooserGroup.AlarmTriggered(strAlarmTime) Then
             Call TriggerAlarm()
             Exit Sub
         End If
@@ -419,15 +419,15 @@ Partial Public Class frmMain
 
         ' Only today's file is used, never Daily's, even when a Daily alarm fired. An empty
         ' SelectedFile falls back to the bundled Rooster.wav, if it exists.
-        Dim objControlTab As ucFileChooserGroup
-        objControlTab = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(0)
+        Dim objFileChooserGroup As ucFileChooserGroup
+        objFileChooserGroup = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(0)
 
-        If objControlTab.SelectedFile <> "" Then
-            If objControlTab.SelectedFileExtension = "wav" OrElse objControlTab.SelectedFileExtension = "WAV" Then
+        If objFileChooserGroup.SelectedFile <> "" Then
+            If objFileChooserGroup.SelectedFileExtension = "wav" OrElse objFileChooserGroup.SelectedFileExtension = "WAV" Then
                 ' BackgroundLoop keeps playing until Audio.Stop is called in SilenceAlarm.
-                My.Computer.Audio.Play(objControlTab.SelectedFile, AudioPlayMode.BackgroundLoop)
+                My.Computer.Audio.Play(objFileChooserGroup.SelectedFile, AudioPlayMode.BackgroundLoop)
             Else
-                Process.Start(objControlTab.SelectedFile)
+                Process.Start(objFileChooserGroup.SelectedFile)
             End If
         Else
             If IO.File.Exists(My.Application.Info.DirectoryPath & "\Sound Files\Rooster.wav") Then _
@@ -443,17 +443,17 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub SilenceAlarm()
 
-        Dim objControlTab As ucFileChooserGroup, Proc() As Process, proc0 As Process
-        objControlTab = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(0)
+        Dim objFileChooserGroup As ucFileChooserGroup, objProcesses() As Process, objProcess As Process
+        objFileChooserGroup = Me.tabDays.Controls.Item(Now.DayOfWeek).Controls(0)
 
-        If objControlTab.SelectedFile <> "" Then
-            If objControlTab.SelectedFileExtension = "wav" OrElse objControlTab.SelectedFileExtension = "WAV" Then
+        If objFileChooserGroup.SelectedFile <> "" Then
+            If objFileChooserGroup.SelectedFileExtension = "wav" OrElse objFileChooserGroup.SelectedFileExtension = "WAV" Then
                 My.Computer.Audio.Stop()
             Else
-                Proc = Process.GetProcessesByName("wmplayer")
+                objProcesses = Process.GetProcessesByName("wmplayer")
 
-                For Each proc0 In Proc
-                    proc0.Kill()
+                For Each objProcess In objProcesses
+                    objProcess.Kill()
                 Next
 
             End If

@@ -306,7 +306,7 @@ Partial Public Class frmMain
         Next
 
         ' objSnoozeMinutes allows 0 to 90, so a saved value outside that range throws here.
-        Me.objSnoozeMinutes.Value = CDec(My.Settings.SnoozeMinutes)
+        Me.objSnoozeMinutes.Value = My.Settings.SnoozeMinutes
 
     End Sub
 

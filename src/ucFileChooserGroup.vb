@@ -82,8 +82,8 @@ Public Class ucFileChooserGroup
             ' Takes the part after the last backslash, then the part after its last dot, without
             ' the dot: "C:\Sounds\Rooster.wav" gives "Rooster.wav", then "wav". A name with no dot
             ' comes back whole, and an empty selection gives "".
-            strFileName = CType(Me.SelectedFile.Split("\").GetValue(Me.SelectedFile.Split("\").GetUpperBound(0)), String)
-            Return CType(strFileName.Split(".").GetValue(strFileName.Split(".").GetUpperBound(0)), String)
+            strFileName = Me.SelectedFile.Split("\").GetValue(Me.SelectedFile.Split("\").GetUpperBound(0))
+            Return strFileName.Split(".").GetValue(strFileName.Split(".").GetUpperBound(0))
         End Get
     End Property
 
@@ -128,7 +128,7 @@ Public Class ucFileChooserGroup
     Private Sub Textbox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxFilePath1.LostFocus, tbxFilePath2.LostFocus
         ' An empty box is allowed and is not checked for a file.
         If sender.Text <> "" Then
-            If Not IO.File.Exists(CType(sender.Text, String)) Then
+            If Not IO.File.Exists(sender.Text) Then
                 MsgBox("File does not exist.")
                 sender.Text = ""
             End If

@@ -197,7 +197,7 @@ Partial Public Class frmMain
     Private Sub frmMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress, btnAlarmCancel.KeyPress
         If boolAlarmTriggered Then
             If Not e.KeyChar.Equals(" "c) Then
-                If Not e.KeyChar.Equals(Chr(13)) Then
+                If Not e.KeyChar.Equals(ControlChars.Cr) Then
                     ' While ringing, any key other than these acts as Snooze, with btnSnooze
                     ' passed as sender so its text picks the branch.
                     Me.btnSnooze_Click(btnSnooze, Nothing)

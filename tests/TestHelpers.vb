@@ -52,12 +52,14 @@ Friend Module TestHelpers
         Return objMain.tabDays.TabPages(intPage).Controls(0)
     End Function
 
-    'Puts every setting back to its default, as on a first start
+    'Puts every setting back to its default, as on a first start: the tests' user.config is deleted
     Sub ResetSettings()
-        For Each objProperty As Configuration.SettingsProperty In Settings.Properties
-            Settings(objProperty.Name) = ComponentModel.TypeDescriptor.GetConverter(objProperty.PropertyType).ConvertFromInvariantString(objProperty.DefaultValue)
+        For Each strCompany As String In IO.Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+            For Each strFolder As String In IO.Directory.GetDirectories(strCompany, "YourAlarmClock.Tests*")
+                IO.Directory.Delete(strFolder, True)
+            Next
         Next
-        Settings.Save()
+        Settings.Reload()
     End Sub
 
     ReadOnly Property Settings() As YourAlarmClock.My.MySettings

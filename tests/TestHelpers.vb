@@ -54,7 +54,7 @@ Friend Module TestHelpers
 
     'Puts every setting back to its default, as on a first start: the tests' user.config is deleted
     Sub ResetSettings()
-        For Each strCompany As String In IO.Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+        For Each strCompany As String In IO.Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData, Environment.SpecialFolderOption.Create))
             For Each strFolder As String In IO.Directory.GetDirectories(strCompany, "YourAlarmClock.Tests*")
                 IO.Directory.Delete(strFolder, True)
             Next
